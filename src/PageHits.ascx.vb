@@ -1,0 +1,4 @@
+Partial Class UserControls_Back_PageHits
+    Inherits System.Web.UI.UserControl
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class kartrisCategoriesData
+End Class

@@ -1,0 +1,2 @@
+Partial Class kartrisTicketsData
+End Class
