@@ -113,7 +113,7 @@ Namespace kartrisBasketDataTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.System.Configuration.ConfigurationManager.ConnectionStrings("kartrisSqlConnectionString").ConnectionString
+            Me._connection.ConnectionString = Global.System.Configuration.ConfigurationManager.ConnectionStrings("ConnectionString").ConnectionString
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _

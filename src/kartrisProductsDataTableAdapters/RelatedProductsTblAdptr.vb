@@ -103,7 +103,7 @@ Namespace kartrisProductsDataTableAdapters
             Me._connection = New SqlConnection
             ' ConnectionStrings returns Nothing for an unknown name, so a missing "KartrisDBsite"
             ' entry fails here with a NullReferenceException.
-            Me._connection.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("KartrisDBsite").ConnectionString
+            Me._connection.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("ConnectionString").ConnectionString
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -16,9 +16,9 @@ Namespace eu.europa.ec
         
         Public Sub New()
             MyBase.New
-            ' AppSettings gives Nothing only when the "EuropaService" key is absent. Any value
+            ' AppSettings gives Nothing only when the "checkVatService.checkVatService" key is absent. Any value
             ' that is present, including an empty one, becomes the service address as is.
-            Dim urlSetting As String = System.Configuration.ConfigurationManager.AppSettings("EuropaService")
+            Dim urlSetting As String = System.Configuration.ConfigurationManager.AppSettings("checkVatService.checkVatService")
             If (Not (urlSetting) Is Nothing) Then
                 Me.Url = urlSetting
             Else

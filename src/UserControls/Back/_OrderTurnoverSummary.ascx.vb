@@ -1,0 +1,4 @@
+Partial Public Class UserControls_Back_OrderTurnoverSummary
+    Inherits System.Web.UI.UserControl
+
+End Class

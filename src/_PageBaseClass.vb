@@ -1,0 +1,6 @@
+''' <summary>
+''' Base class of the back-office pages.
+''' </summary>
+Public Class _PageBaseClass
+    Inherits System.Web.UI.Page
+End Class
