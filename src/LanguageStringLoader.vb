@@ -109,6 +109,16 @@ Friend NotInheritable Class LanguageStringLoader
     ''' <remarks></remarks>
     Public Shared Sub FlushLanguageStrings(ByVal PropertyValue As String, ByVal PropertyName As String, ByVal Language_ID As String, _
                                            ByVal ClassName As String)
+        Using cn As New SqlConnection(System.Configuration.ConfigurationManager.ConnectionStrings("ConnectionString").ConnectionString), _
+              cmd As New SqlCommand("UPDATE tblKartrisLanguageStrings SET LS_Value = @Value WHERE LS_Name = @Name AND LS_LangID = @LangID" & _
+                                    " AND (LS_ClassName = @ClassName OR LS_VirtualPath = @ClassName)", cn)
+            cmd.Parameters.AddWithValue("@Value", PropertyValue)
+            cmd.Parameters.AddWithValue("@Name", PropertyName)
+            cmd.Parameters.AddWithValue("@LangID", CInt(Language_ID))
+            cmd.Parameters.AddWithValue("@ClassName", ClassName)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
 End Class

@@ -207,13 +207,13 @@ Namespace kartrisLanguageDataTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
             Me._commandCollection(0).Connection = Me.GetConnection()
             Me._commandCollection(0).CommandText = "SELECT * FROM [dbo].[tblKartrisLanguageElements]"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlClient.SqlParameter = Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand
             Me._commandCollection(1).Connection = Me.GetConnection()
             Me._commandCollection(1).CommandText = "SELECT * FROM [dbo].[tblKartrisLanguageElements] WHERE ([LE_TypeID] = @LE_TypeID A"& _ 
                 "ND [LE_ParentID] = @LE_ParentID)"
-            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             param = Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             param = Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LE_TypeID", Global.System.Data.SqlDbType.TinyInt, 1, Global.System.Data.ParameterDirection.Input, 3, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             param = Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LE_ParentID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -221,9 +221,9 @@ Namespace kartrisLanguageDataTableAdapters
             Me._commandCollection(2).Connection = Me.GetConnection()
             Me._commandCollection(2).CommandText = "SELECT * FROM [dbo].[tblKartrisLanguageElements] WHERE ([LE_LanguageID] = @LE_LangI"& _ 
                 "D)"
-            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             param = Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            param = Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LE_LanguageID", Global.System.Data.SqlDbType.TinyInt, 1, Global.System.Data.ParameterDirection.Input, 3, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            param = Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LE_LangID", Global.System.Data.SqlDbType.TinyInt, 1, Global.System.Data.ParameterDirection.Input, 3, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand
             Me._commandCollection(3).Connection = Me.GetConnection()
             Me._commandCollection(3).CommandText = "spKartrisLanguageElements_GetByLanguageFallback"
