@@ -17,7 +17,7 @@ Public Class Admin_CustomPages
 
 #Region "Methods"
 
-    Protected Sub ShowMasterUpdateMessage()
+    Protected Sub ShowMasterUpdateMessage() Handles _UC_CustomPages.PageSaved
         ' Requires the Admin master page: any other master throws InvalidCastException, and having
         ' no master throws NullReferenceException.
         CType(Me.Master, Admin).DataUpdated()

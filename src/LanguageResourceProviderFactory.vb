@@ -1,23 +1,21 @@
-Imports System.Web.Compilation
-
 ''' <summary>
 ''' The site's resource provider: pages and controls get their texts from the language strings
 ''' through LanguageStringLoader, local resources by the page's virtual path, global ones by
 ''' class name. Registered in Web.config (globalization/resourceProviderFactoryType).
 ''' </summary>
 Public Class LanguageResourceProviderFactory
-    Inherits ResourceProviderFactory
+    Inherits System.Web.Compilation.ResourceProviderFactory
 
-    Public Overrides Function CreateGlobalResourceProvider(ByVal classKey As String) As IResourceProvider
+    Public Overrides Function CreateGlobalResourceProvider(ByVal classKey As String) As System.Web.Compilation.IResourceProvider
         Return New LanguageResourceProvider(Nothing, classKey)
     End Function
 
-    Public Overrides Function CreateLocalResourceProvider(ByVal virtualPath As String) As IResourceProvider
+    Public Overrides Function CreateLocalResourceProvider(ByVal virtualPath As String) As System.Web.Compilation.IResourceProvider
         Return New LanguageResourceProvider(System.Web.VirtualPathUtility.ToAppRelative(virtualPath), Nothing)
     End Function
 
     Private Class LanguageResourceProvider
-        Implements IResourceProvider
+        Implements System.Web.Compilation.IResourceProvider
 
         Private ReadOnly _virtualPath As String
         Private ReadOnly _className As String
@@ -32,11 +30,11 @@ Public Class LanguageResourceProviderFactory
             Return LanguageStringLoader.LoadLanguageStrings(_virtualPath, _className, culture.Name, False, Nothing)
         End Function
 
-        Public Function GetObject(ByVal resourceKey As String, ByVal culture As System.Globalization.CultureInfo) As Object Implements IResourceProvider.GetObject
+        Public Function GetObject(ByVal resourceKey As String, ByVal culture As System.Globalization.CultureInfo) As Object Implements System.Web.Compilation.IResourceProvider.GetObject
             Return Strings(culture)(resourceKey)
         End Function
 
-        Public ReadOnly Property ResourceReader As System.Resources.IResourceReader Implements IResourceProvider.ResourceReader
+        Public ReadOnly Property ResourceReader As System.Resources.IResourceReader Implements System.Web.Compilation.IResourceProvider.ResourceReader
             Get
                 Return New StringsReader(Strings(Nothing))
             End Get
