@@ -101,7 +101,7 @@ Namespace kartrisProductsDataTableAdapters
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New SqlConnection
-            ' ConnectionStrings returns Nothing for an unknown name, so a missing "KartrisDBsite"
+            ' ConnectionStrings returns Nothing for an unknown name, so a missing "ConnectionString"
             ' entry fails here with a NullReferenceException.
             Me._connection.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("ConnectionString").ConnectionString
         End Sub
