@@ -4,12 +4,9 @@
 ' program, or the path given as the first argument). Children are answered in the namespace
 ' the request's children used (checkVatService sends them unqualified, checkVatService1 qualified).
 Imports System.IO
-Imports System.Net
-Imports System.Text
 Imports System.Xml.Linq
 
 Module Program
-    ReadOnly Soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
     ReadOnly Types As XNamespace = "urn:ec.europa.eu:taxud:vies:services:checkVat:types"
     ReadOnly Traders As New Dictionary(Of String, String())
 
@@ -20,31 +17,15 @@ Module Program
             Dim f = line.Split("|"c).Select(Function(s) s.Trim()).ToArray()
             Traders(Key(f(0), f(1))) = f
         Next
-        Dim listener As New HttpListener()
-        listener.Prefixes.Add("http://127.0.0.1:8081/")
-        listener.Start()
         Console.WriteLine("VIES stand-in on http://127.0.0.1:8081/ with " & Traders.Count & " traders from " & file)
-        Do
-            Dim ctx = listener.GetContext()
-            Dim status = 200, reply As XElement
-            Try
-                Dim op = XDocument.Load(ctx.Request.InputStream).Root.Element(Soap + "Body").Elements().First()
+        SoapListener.Serve("http://127.0.0.1:8081/",
+            Function(op, action)
                 Select Case If(op.Name.Namespace = Types, op.Name.LocalName, "")
-                    Case "checkVat" : reply = CheckVat(op, False)
-                    Case "checkVatApprox" : reply = CheckVat(op, True)
+                    Case "checkVat" : Return CheckVat(op, False)
+                    Case "checkVatApprox" : Return CheckVat(op, True)
                     Case Else : Throw New InvalidOperationException("Unknown operation " & op.Name.ToString())
                 End Select
-            Catch ex As Exception
-                status = 500
-                reply = New XElement(Soap + "Fault", New XElement("faultcode", "soap:Client"), New XElement("faultstring", ex.Message))
-            End Try
-            Dim body = Encoding.UTF8.GetBytes(New XDocument(New XElement(Soap + "Envelope",
-                New XAttribute(XNamespace.Xmlns + "soap", Soap.NamespaceName), New XElement(Soap + "Body", reply))).ToString())
-            ctx.Response.StatusCode = status
-            ctx.Response.ContentType = "text/xml; charset=utf-8"
-            ctx.Response.OutputStream.Write(body, 0, body.Length)
-            ctx.Response.Close()
-        Loop
+            End Function)
     End Sub
 
     Function Key(country As String, number As String) As String
