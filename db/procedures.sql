@@ -807,8 +807,8 @@ BEGIN
   ORDER BY t.TIC_CreateDate DESC, t.TIC_ID DESC;
 END //
 
-DROP PROCEDURE IF EXISTS spKartrisTickets_Reopen //
-CREATE PROCEDURE spKartrisTickets_Reopen(IN TIC_U_ID INT)
+DROP PROCEDURE IF EXISTS spKartrisTickets_GetByUserID //
+CREATE PROCEDURE spKartrisTickets_GetByUserID(IN TIC_U_ID INT)
 BEGIN
   -- Called by TicketsTblAdptr.GetByUserID: the user's tickets, newest first.
   SELECT t.TIC_ID, t.TIC_U_ID, u.U_Username, t.TIC_CreateDate, t.TIC_Title, t.TIC_ExtArtNo, t.TIC_Message, t.TIC_Replied, t.TIC_Status

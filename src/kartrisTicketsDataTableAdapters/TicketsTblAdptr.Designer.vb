@@ -141,7 +141,7 @@ Namespace kartrisTicketsDataTableAdapters
             Me._commandCollection(4).Parameters.Add(New System.Data.SqlClient.SqlParameter("@LangID", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, 10, 0, Nothing, System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5) = New System.Data.SqlClient.SqlCommand()
             Me._commandCollection(5).Connection = Me.GetConnection
-            Me._commandCollection(5).CommandText = "spKartrisTickets_Reopen"
+            Me._commandCollection(5).CommandText = "spKartrisTickets_GetByUserID"
             Me._commandCollection(5).CommandType = System.Data.CommandType.StoredProcedure
             Me._commandCollection(5).Parameters.Add(New System.Data.SqlClient.SqlParameter("@RETURN_VALUE", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New System.Data.SqlClient.SqlParameter("@TIC_U_ID", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, 10, 0, Nothing, System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
