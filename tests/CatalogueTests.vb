@@ -1,7 +1,7 @@
 Imports kartrisProductsDataTableAdapters
 Imports kartrisCategoriesDataTableAdapters
 
-''' <summary>J4, J5: products, related products and the category tree, from a catalogue of the
+''' <summary>Products, related products and the category tree, from a catalogue of the
 ''' tests' own (languages 221 and 222, IDs from 99100 to 99599).</summary>
 Public Class CatalogueTests
     Implements IDisposable

@@ -1,6 +1,6 @@
 Imports kartrisBasketDataTableAdapters
 
-''' <summary>J6: customers, orders, saved baskets, wish lists, discounts, affiliates and the mailing list
+''' <summary>Customers, orders, saved baskets, wish lists, discounts, affiliates and the mailing list
 ''' through CustomersTblAdptr, from the tests' own rows: users 96001-96003, orders 96001-96003,
 ''' baskets 96501-96503 (items 96601, 96602), version 96777, customer group 96001, product 96001.</summary>
 Public Class CustomersTests

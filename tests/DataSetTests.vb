@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J8: each typed DataSet takes rows through its typed Add…Row, gives them back typed, and
+''' <summary>Each typed DataSet takes rows through its typed Add…Row, gives them back typed, and
 ''' goes through XML unchanged.</summary>
 Public Class DataSetTests
 

@@ -1,6 +1,6 @@
 Imports kartrisLanguageDataTableAdapters
 
-''' <summary>J2, J3: a page's or a control's texts through LanguageStringLoader; the language strings
+''' <summary>A page's or a control's texts through LanguageStringLoader; the language strings
 ''' and language elements adapters. Rows of a language (211) and names of the tests' own.</summary>
 Public Class LanguageTests
     Implements IDisposable

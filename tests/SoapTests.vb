@@ -1,4 +1,4 @@
-''' <summary>J9, J10: the two SOAP clients against the VAT check and licence stand-ins.
+''' <summary>The two SOAP clients against the VAT check and licence stand-ins.
 ''' Under Mono, the first SOAP client of an AppDomain hands its configuration over to System.Web,
 ''' which outside a web host loses the application's settings (its own address included). So each
 ''' test runs in an AppDomain of its own and gives the client the address that the configuration

@@ -1,6 +1,6 @@
 Imports kartrisTicketsDataTableAdapters
 
-''' <summary>J7: support tickets through TicketsTblAdptr, from the tests' own users (95001, 95002) and
+''' <summary>Support tickets through TicketsTblAdptr, from the tests' own users (95001, 95002) and
 ''' tickets (95101-95103); an output parameter, NULL parameters and a MariaDB error through the stand-in.</summary>
 Public Class TicketsTests
     Implements IDisposable

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Http
 Imports System.Text.RegularExpressions
 
-''' <summary>J11–J14: the site's pages over HTTP against the started site (http://127.0.0.1:8080),
+''' <summary>The site's pages over HTTP against the started site (http://127.0.0.1:8080),
 ''' with rows of the tests' own (names starting "WTest", IDs from 990001, orders' IDs given so
 ''' that no other test's ID range takes them).</summary>
 Public Class WebTests
