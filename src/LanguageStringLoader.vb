@@ -78,12 +78,12 @@ Friend NotInheritable Class LanguageStringLoader
                 ' A database null also counts as missing, since DBNull converts to an empty
                 ' string.
                 If _drwRes("PP_Translation").ToString = String.Empty OrElse _drwRes("PP_Translation").ToString Is Nothing Then
-                    Dim srtProp As String = _drwRes("PP_Name").ToString
+                    Dim strProp As String = _drwRes("PP_Name").ToString
                     ' The placeholder is the name after its first underscore, e.g.
                     ' "ContentText_Title" gives "[*Title*]". A name without an underscore is used
                     ' whole, because IndexOf returns -1.
                     oLDicts.Add(_drwRes("PP_Name").ToString, _
-                    "[*" & Right(srtProp, srtProp.Length - srtProp.IndexOf("_") - 1) & "*]")
+                    "[*" & Right(strProp, strProp.Length - strProp.IndexOf("_") - 1) & "*]")
                 Else
                     oLDicts.Add(_drwRes("PP_Name").ToString, _drwRes("PP_Translation").ToString)
                 End If

@@ -326,33 +326,33 @@ Partial Public Class kartrisLanguageData
 
         Private _langIdColumn As Global.System.Data.DataColumn
 
-        Private _column2 As Global.System.Data.DataColumn
+        Private _langBackNameColumn As Global.System.Data.DataColumn
 
-        Private _column3 As Global.System.Data.DataColumn
+        Private _langFrontNameColumn As Global.System.Data.DataColumn
 
-        Private _column4 As Global.System.Data.DataColumn
+        Private _langSkinLocationColumn As Global.System.Data.DataColumn
 
-        Private _column5 As Global.System.Data.DataColumn
+        Private _langLiveFrontColumn As Global.System.Data.DataColumn
 
-        Private _column6 As Global.System.Data.DataColumn
+        Private _langLiveBackColumn As Global.System.Data.DataColumn
 
-        Private _column7 As Global.System.Data.DataColumn
+        Private _langEmailFromColumn As Global.System.Data.DataColumn
 
-        Private _column8 As Global.System.Data.DataColumn
+        Private _langEmailToColumn As Global.System.Data.DataColumn
 
-        Private _column9 As Global.System.Data.DataColumn
+        Private _langEmailToContactColumn As Global.System.Data.DataColumn
 
-        Private _column10 As Global.System.Data.DataColumn
+        Private _langDateFormatColumn As Global.System.Data.DataColumn
 
-        Private _column11 As Global.System.Data.DataColumn
+        Private _langDateAndTimeFormatColumn As Global.System.Data.DataColumn
 
-        Private _column12 As Global.System.Data.DataColumn
+        Private _langCultureColumn As Global.System.Data.DataColumn
 
-        Private _column13 As Global.System.Data.DataColumn
+        Private _langUiCultureColumn As Global.System.Data.DataColumn
 
-        Private _column14 As Global.System.Data.DataColumn
+        Private _langMasterColumn As Global.System.Data.DataColumn
 
-        Private _column15 As Global.System.Data.DataColumn
+        Private _langThemeColumn As Global.System.Data.DataColumn
 
         Private _rowChangingHandler As LanguagesRowChangeEventHandler
 

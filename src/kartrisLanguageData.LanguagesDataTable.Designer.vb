@@ -18,98 +18,98 @@ Partial Public Class kartrisLanguageData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_BackNameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column2
+                Return Me._langBackNameColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_FrontNameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column3
+                Return Me._langFrontNameColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_SkinLocationColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column4
+                Return Me._langSkinLocationColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_LiveFrontColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column5
+                Return Me._langLiveFrontColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_LiveBackColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column6
+                Return Me._langLiveBackColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_EmailFromColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column7
+                Return Me._langEmailFromColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_EmailToColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column8
+                Return Me._langEmailToColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_EmailToContactColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column9
+                Return Me._langEmailToContactColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_DateFormatColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column10
+                Return Me._langDateFormatColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_DateAndTimeFormatColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column11
+                Return Me._langDateAndTimeFormatColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_CultureColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column12
+                Return Me._langCultureColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_UICultureColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column13
+                Return Me._langUiCultureColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_MasterColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column14
+                Return Me._langMasterColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property LANG_ThemeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._column15
+                Return Me._langThemeColumn
             End Get
         End Property
         
@@ -177,71 +177,71 @@ Partial Public Class kartrisLanguageData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitializeColumns()
             Me._langIdColumn = MyBase.Columns("LANG_ID")
-            Me._column2 = MyBase.Columns("LANG_BackName")
-            Me._column3 = MyBase.Columns("LANG_FrontName")
-            Me._column4 = MyBase.Columns("LANG_SkinLocation")
-            Me._column5 = MyBase.Columns("LANG_LiveFront")
-            Me._column6 = MyBase.Columns("LANG_LiveBack")
-            Me._column7 = MyBase.Columns("LANG_EmailFrom")
-            Me._column8 = MyBase.Columns("LANG_EmailTo")
-            Me._column9 = MyBase.Columns("LANG_EmailToContact")
-            Me._column10 = MyBase.Columns("LANG_DateFormat")
-            Me._column11 = MyBase.Columns("LANG_DateAndTimeFormat")
-            Me._column12 = MyBase.Columns("LANG_Culture")
-            Me._column13 = MyBase.Columns("LANG_UICulture")
-            Me._column14 = MyBase.Columns("LANG_Master")
-            Me._column15 = MyBase.Columns("LANG_Theme")
+            Me._langBackNameColumn = MyBase.Columns("LANG_BackName")
+            Me._langFrontNameColumn = MyBase.Columns("LANG_FrontName")
+            Me._langSkinLocationColumn = MyBase.Columns("LANG_SkinLocation")
+            Me._langLiveFrontColumn = MyBase.Columns("LANG_LiveFront")
+            Me._langLiveBackColumn = MyBase.Columns("LANG_LiveBack")
+            Me._langEmailFromColumn = MyBase.Columns("LANG_EmailFrom")
+            Me._langEmailToColumn = MyBase.Columns("LANG_EmailTo")
+            Me._langEmailToContactColumn = MyBase.Columns("LANG_EmailToContact")
+            Me._langDateFormatColumn = MyBase.Columns("LANG_DateFormat")
+            Me._langDateAndTimeFormatColumn = MyBase.Columns("LANG_DateAndTimeFormat")
+            Me._langCultureColumn = MyBase.Columns("LANG_Culture")
+            Me._langUiCultureColumn = MyBase.Columns("LANG_UICulture")
+            Me._langMasterColumn = MyBase.Columns("LANG_Master")
+            Me._langThemeColumn = MyBase.Columns("LANG_Theme")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub BuildColumns()
             Me._langIdColumn = New Global.System.Data.DataColumn("LANG_ID", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._langIdColumn)
-            Me._column2 = New Global.System.Data.DataColumn("LANG_BackName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column2)
-            Me._column3 = New Global.System.Data.DataColumn("LANG_FrontName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column3)
-            Me._column4 = New Global.System.Data.DataColumn("LANG_SkinLocation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column4)
-            Me._column5 = New Global.System.Data.DataColumn("LANG_LiveFront", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column5)
-            Me._column6 = New Global.System.Data.DataColumn("LANG_LiveBack", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column6)
-            Me._column7 = New Global.System.Data.DataColumn("LANG_EmailFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column7)
-            Me._column8 = New Global.System.Data.DataColumn("LANG_EmailTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column8)
-            Me._column9 = New Global.System.Data.DataColumn("LANG_EmailToContact", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column9)
-            Me._column10 = New Global.System.Data.DataColumn("LANG_DateFormat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column10)
-            Me._column11 = New Global.System.Data.DataColumn("LANG_DateAndTimeFormat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column11)
-            Me._column12 = New Global.System.Data.DataColumn("LANG_Culture", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column12)
-            Me._column13 = New Global.System.Data.DataColumn("LANG_UICulture", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column13)
-            Me._column14 = New Global.System.Data.DataColumn("LANG_Master", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column14)
-            Me._column15 = New Global.System.Data.DataColumn("LANG_Theme", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._column15)
+            Me._langBackNameColumn = New Global.System.Data.DataColumn("LANG_BackName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langBackNameColumn)
+            Me._langFrontNameColumn = New Global.System.Data.DataColumn("LANG_FrontName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langFrontNameColumn)
+            Me._langSkinLocationColumn = New Global.System.Data.DataColumn("LANG_SkinLocation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langSkinLocationColumn)
+            Me._langLiveFrontColumn = New Global.System.Data.DataColumn("LANG_LiveFront", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langLiveFrontColumn)
+            Me._langLiveBackColumn = New Global.System.Data.DataColumn("LANG_LiveBack", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langLiveBackColumn)
+            Me._langEmailFromColumn = New Global.System.Data.DataColumn("LANG_EmailFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langEmailFromColumn)
+            Me._langEmailToColumn = New Global.System.Data.DataColumn("LANG_EmailTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langEmailToColumn)
+            Me._langEmailToContactColumn = New Global.System.Data.DataColumn("LANG_EmailToContact", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langEmailToContactColumn)
+            Me._langDateFormatColumn = New Global.System.Data.DataColumn("LANG_DateFormat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langDateFormatColumn)
+            Me._langDateAndTimeFormatColumn = New Global.System.Data.DataColumn("LANG_DateAndTimeFormat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langDateAndTimeFormatColumn)
+            Me._langCultureColumn = New Global.System.Data.DataColumn("LANG_Culture", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langCultureColumn)
+            Me._langUiCultureColumn = New Global.System.Data.DataColumn("LANG_UICulture", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langUiCultureColumn)
+            Me._langMasterColumn = New Global.System.Data.DataColumn("LANG_Master", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langMasterColumn)
+            Me._langThemeColumn = New Global.System.Data.DataColumn("LANG_Theme", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._langThemeColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._langIdColumn}, true))
             Me._langIdColumn.AllowDBNull = false
             Me._langIdColumn.Unique = true
-            Me._column2.MaxLength = 50
-            Me._column3.MaxLength = 50
-            Me._column4.MaxLength = 50
-            Me._column5.AllowDBNull = false
-            Me._column6.AllowDBNull = false
-            Me._column7.MaxLength = 255
-            Me._column8.MaxLength = 255
-            Me._column9.MaxLength = 255
-            Me._column10.MaxLength = 50
-            Me._column11.MaxLength = 50
-            Me._column12.MaxLength = 50
-            Me._column13.MaxLength = 50
-            Me._column14.MaxLength = 50
-            Me._column15.MaxLength = 50
+            Me._langBackNameColumn.MaxLength = 50
+            Me._langFrontNameColumn.MaxLength = 50
+            Me._langSkinLocationColumn.MaxLength = 50
+            Me._langLiveFrontColumn.AllowDBNull = false
+            Me._langLiveBackColumn.AllowDBNull = false
+            Me._langEmailFromColumn.MaxLength = 255
+            Me._langEmailToColumn.MaxLength = 255
+            Me._langEmailToContactColumn.MaxLength = 255
+            Me._langDateFormatColumn.MaxLength = 50
+            Me._langDateAndTimeFormatColumn.MaxLength = 50
+            Me._langCultureColumn.MaxLength = 50
+            Me._langUiCultureColumn.MaxLength = 50
+            Me._langMasterColumn.MaxLength = 50
+            Me._langThemeColumn.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

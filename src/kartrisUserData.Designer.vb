@@ -396,35 +396,35 @@ Partial Public Class kartrisUserData
         
         Private _affiliateIdColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnOne As Global.System.Data.DataColumn
+        Private _approvedColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnTwo As Global.System.Data.DataColumn
+        Private _customerGroupIdColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnThree As Global.System.Data.DataColumn
+        Private _affiliateCommissionColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnFour As Global.System.Data.DataColumn
+        Private _languageIdColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnFive As Global.System.Data.DataColumn
+        Private _mlSignupDateTimeColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnSix As Global.System.Data.DataColumn
+        Private _mlSignupIpColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnSeven As Global.System.Data.DataColumn
+        Private _mlConfirmationDateTimeColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnEight As Global.System.Data.DataColumn
+        Private _mlConfirmationIpColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnNine As Global.System.Data.DataColumn
+        Private _mlRandomKeyColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnTen As Global.System.Data.DataColumn
+        Private _mlFormatColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnEleven As Global.System.Data.DataColumn
+        Private _mlSendMailColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnTwelve As Global.System.Data.DataColumn
+        Private _isAffiliateColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnThirteen As Global.System.Data.DataColumn
+        Private _tempPasswordColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnFourteen As Global.System.Data.DataColumn
+        Private _tempPasswordExpiryColumn As Global.System.Data.DataColumn
         
-        Private _unmappedColumnFifteen As Global.System.Data.DataColumn
+        Private _accountHolderNameColumn As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()

@@ -5,105 +5,105 @@ Partial Public Class kartrisUserData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ApprovedColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnOne
+                Return Me._approvedColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_CustomerGroupiDColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnTwo
+                Return Me._customerGroupIdColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_AffiliateCommissionColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnThree
+                Return Me._affiliateCommissionColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_LanguageIDColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnFour
+                Return Me._languageIdColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_SignupDateTimeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnFive
+                Return Me._mlSignupDateTimeColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_SignupIPColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnSix
+                Return Me._mlSignupIpColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_ConfirmationDateTimeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnSeven
+                Return Me._mlConfirmationDateTimeColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_ConfirmationIPColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnEight
+                Return Me._mlConfirmationIpColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_RandomKeyColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnNine
+                Return Me._mlRandomKeyColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_FormatColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnTen
+                Return Me._mlFormatColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_ML_SendMailColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnEleven
+                Return Me._mlSendMailColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_IsAffiliateColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnTwelve
+                Return Me._isAffiliateColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_TempPasswordColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnThirteen
+                Return Me._tempPasswordColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_TempPasswordExpiryColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnFourteen
+                Return Me._tempPasswordExpiryColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_AccountHolderNameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._unmappedColumnFifteen
+                Return Me._accountHolderNameColumn
             End Get
         End Property
         
@@ -148,21 +148,21 @@ Partial Public Class kartrisUserData
             Me._cardIssueNumberColumn = MyBase.Columns("U_Card_IssueNumber")
             Me._cardSecurityNumberColumn = MyBase.Columns("U_Card_SecurityNumber")
             Me._affiliateIdColumn = MyBase.Columns("U_AffiliateID")
-            Me._unmappedColumnOne = MyBase.Columns("U_Approved")
-            Me._unmappedColumnTwo = MyBase.Columns("U_CustomerGroupiD")
-            Me._unmappedColumnThree = MyBase.Columns("U_AffiliateCommission")
-            Me._unmappedColumnFour = MyBase.Columns("U_LanguageID")
-            Me._unmappedColumnFive = MyBase.Columns("U_ML_SignupDateTime")
-            Me._unmappedColumnSix = MyBase.Columns("U_ML_SignupIP")
-            Me._unmappedColumnSeven = MyBase.Columns("U_ML_ConfirmationDateTime")
-            Me._unmappedColumnEight = MyBase.Columns("U_ML_ConfirmationIP")
-            Me._unmappedColumnNine = MyBase.Columns("U_ML_RandomKey")
-            Me._unmappedColumnTen = MyBase.Columns("U_ML_Format")
-            Me._unmappedColumnEleven = MyBase.Columns("U_ML_SendMail")
-            Me._unmappedColumnTwelve = MyBase.Columns("U_IsAffiliate")
-            Me._unmappedColumnThirteen = MyBase.Columns("U_TempPassword")
-            Me._unmappedColumnFourteen = MyBase.Columns("U_TempPasswordExpiry")
-            Me._unmappedColumnFifteen = MyBase.Columns("U_AccountHolderName")
+            Me._approvedColumn = MyBase.Columns("U_Approved")
+            Me._customerGroupIdColumn = MyBase.Columns("U_CustomerGroupiD")
+            Me._affiliateCommissionColumn = MyBase.Columns("U_AffiliateCommission")
+            Me._languageIdColumn = MyBase.Columns("U_LanguageID")
+            Me._mlSignupDateTimeColumn = MyBase.Columns("U_ML_SignupDateTime")
+            Me._mlSignupIpColumn = MyBase.Columns("U_ML_SignupIP")
+            Me._mlConfirmationDateTimeColumn = MyBase.Columns("U_ML_ConfirmationDateTime")
+            Me._mlConfirmationIpColumn = MyBase.Columns("U_ML_ConfirmationIP")
+            Me._mlRandomKeyColumn = MyBase.Columns("U_ML_RandomKey")
+            Me._mlFormatColumn = MyBase.Columns("U_ML_Format")
+            Me._mlSendMailColumn = MyBase.Columns("U_ML_SendMail")
+            Me._isAffiliateColumn = MyBase.Columns("U_IsAffiliate")
+            Me._tempPasswordColumn = MyBase.Columns("U_TempPassword")
+            Me._tempPasswordExpiryColumn = MyBase.Columns("U_TempPasswordExpiry")
+            Me._accountHolderNameColumn = MyBase.Columns("U_AccountHolderName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -197,36 +197,36 @@ Partial Public Class kartrisUserData
             MyBase.Columns.Add(Me._cardSecurityNumberColumn)
             Me._affiliateIdColumn = New Global.System.Data.DataColumn("U_AffiliateID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._affiliateIdColumn)
-            Me._unmappedColumnOne = New Global.System.Data.DataColumn("U_Approved", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnOne)
-            Me._unmappedColumnTwo = New Global.System.Data.DataColumn("U_CustomerGroupiD", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnTwo)
-            Me._unmappedColumnThree = New Global.System.Data.DataColumn("U_AffiliateCommission", GetType(Single), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnThree)
-            Me._unmappedColumnFour = New Global.System.Data.DataColumn("U_LanguageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnFour)
-            Me._unmappedColumnFive = New Global.System.Data.DataColumn("U_ML_SignupDateTime", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnFive)
-            Me._unmappedColumnSix = New Global.System.Data.DataColumn("U_ML_SignupIP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnSix)
-            Me._unmappedColumnSeven = New Global.System.Data.DataColumn("U_ML_ConfirmationDateTime", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnSeven)
-            Me._unmappedColumnEight = New Global.System.Data.DataColumn("U_ML_ConfirmationIP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnEight)
-            Me._unmappedColumnNine = New Global.System.Data.DataColumn("U_ML_RandomKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnNine)
-            Me._unmappedColumnTen = New Global.System.Data.DataColumn("U_ML_Format", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnTen)
-            Me._unmappedColumnEleven = New Global.System.Data.DataColumn("U_ML_SendMail", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnEleven)
-            Me._unmappedColumnTwelve = New Global.System.Data.DataColumn("U_IsAffiliate", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnTwelve)
-            Me._unmappedColumnThirteen = New Global.System.Data.DataColumn("U_TempPassword", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnThirteen)
-            Me._unmappedColumnFourteen = New Global.System.Data.DataColumn("U_TempPasswordExpiry", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnFourteen)
-            Me._unmappedColumnFifteen = New Global.System.Data.DataColumn("U_AccountHolderName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._unmappedColumnFifteen)
+            Me._approvedColumn = New Global.System.Data.DataColumn("U_Approved", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._approvedColumn)
+            Me._customerGroupIdColumn = New Global.System.Data.DataColumn("U_CustomerGroupiD", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._customerGroupIdColumn)
+            Me._affiliateCommissionColumn = New Global.System.Data.DataColumn("U_AffiliateCommission", GetType(Single), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._affiliateCommissionColumn)
+            Me._languageIdColumn = New Global.System.Data.DataColumn("U_LanguageID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._languageIdColumn)
+            Me._mlSignupDateTimeColumn = New Global.System.Data.DataColumn("U_ML_SignupDateTime", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlSignupDateTimeColumn)
+            Me._mlSignupIpColumn = New Global.System.Data.DataColumn("U_ML_SignupIP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlSignupIpColumn)
+            Me._mlConfirmationDateTimeColumn = New Global.System.Data.DataColumn("U_ML_ConfirmationDateTime", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlConfirmationDateTimeColumn)
+            Me._mlConfirmationIpColumn = New Global.System.Data.DataColumn("U_ML_ConfirmationIP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlConfirmationIpColumn)
+            Me._mlRandomKeyColumn = New Global.System.Data.DataColumn("U_ML_RandomKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlRandomKeyColumn)
+            Me._mlFormatColumn = New Global.System.Data.DataColumn("U_ML_Format", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlFormatColumn)
+            Me._mlSendMailColumn = New Global.System.Data.DataColumn("U_ML_SendMail", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._mlSendMailColumn)
+            Me._isAffiliateColumn = New Global.System.Data.DataColumn("U_IsAffiliate", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._isAffiliateColumn)
+            Me._tempPasswordColumn = New Global.System.Data.DataColumn("U_TempPassword", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._tempPasswordColumn)
+            Me._tempPasswordExpiryColumn = New Global.System.Data.DataColumn("U_TempPasswordExpiry", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._tempPasswordExpiryColumn)
+            Me._accountHolderNameColumn = New Global.System.Data.DataColumn("U_AccountHolderName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._accountHolderNameColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._idColumn}, true))
             Me._idColumn.AllowDBNull = false
             Me._idColumn.Unique = true
