@@ -117,7 +117,7 @@ Partial Public Class kartrisUserData
         
         Private _tempPasswordColumn As Global.System.Data.DataColumn
         
-        Private _createdDateColumn As Global.System.Data.DataColumn
+        Private _tempPasswordExpiryColumn As Global.System.Data.DataColumn
         
         Private _accountHolderNameColumn As Global.System.Data.DataColumn
         
@@ -233,7 +233,7 @@ Partial Public Class kartrisUserData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property U_TempPasswordExpiryColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._createdDateColumn
+                Return Me._tempPasswordExpiryColumn
             End Get
         End Property
         
@@ -323,7 +323,7 @@ Partial Public Class kartrisUserData
             Me._idColumn = MyBase.Columns("U_ID")
             Me._isAffiliateColumn = MyBase.Columns("U_IsAffiliate")
             Me._tempPasswordColumn = MyBase.Columns("U_TempPassword")
-            Me._createdDateColumn = MyBase.Columns("U_TempPasswordExpiry")
+            Me._tempPasswordExpiryColumn = MyBase.Columns("U_TempPasswordExpiry")
             Me._accountHolderNameColumn = MyBase.Columns("U_AccountHolderName")
         End Sub
         
