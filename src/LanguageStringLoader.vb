@@ -20,7 +20,6 @@ Friend NotInheritable Class LanguageStringLoader
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Shared Function GetLanguageIDByCulture(ByVal strCulture As String) As Integer
-        Dim _adpLang As New kartrisLanguageDataTableAdapters.LanguagesTblAdptr
         GetLanguageIDByCulture = LanguagesBLL.GetLanguageIDByCulture_s(strCulture)
     End Function
 
